@@ -15,13 +15,4 @@ Partial Public Class Form1
         System.Windows.Forms.Application.Run(New Form1())
     End Sub
 
-   ''' <summary>
-   ''' Both operands are String, so + concatenates: entering 2 and 3 displays 23, not 5.
-   ''' </summary>
-   Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-      'joins the two entries as text and displays the result
-      lblSum.Text = txtFirstNumber.Text + txtSecondNumber.Text
-
-   End Sub
-
 End Class
